@@ -34,7 +34,7 @@ Public Class 魔物機率uiTests
     End Function
 
     Private Function 評價() As String
-        CType(控制項("計算鈕"), Button).PerformClick()
+        計算()
         Return 控制項("評價").Text
     End Function
 

@@ -337,13 +337,14 @@ Public Class 魔物機率ui
         ' This uses a fixed four-slot pattern for the sub target: two sure slots, then slots
         ' reached with 承接機率 and 承接機率^2. It ignores 報酬術. Example: 承接機率 0.6875 at 50% gives a miss
         ' of about 0.125 and an expectation of about 1.58.
-        If 小目標A機率 > 0 Then '小目標A取得，在原本10格最大值上減少一格。目標A有所增減的話，通常也會跟著一起消失，所以設定為獨立增減。
+        ' Both sub targets count only while 小目標yn is checked, so hidden values are left out.
+        If 小目標有無 And 小目標A機率 > 0 Then '小目標A取得，在原本10格最大值上減少一格。目標A有所增減的話，通常也會跟著一起消失，所以設定為獨立增減。
             目標失敗機率 = (1 - 小目標A機率)
             一次期望值 = 小目標A機率 * 小目標A數量
             連續不中 = 連續不中 * 目標失敗機率 * 目標失敗機率 * ((承接機率 * 目標失敗機率) + (1 - 承接機率)) * ((承接機率 ^ 2 * 目標失敗機率) + (1 - (承接機率 ^ 2)))
             目標期望值 = 目標期望值 + 一次期望值 + 一次期望值 + 一次期望值 * 承接機率 + 一次期望值 * (承接機率 ^ 2)
         End If
-        If 小目標B機率 > 0 Then '小目標B取得，在原本10格最大值上減少一格。目標A有所增減的話，通常也會跟著一起消失，所以設定為獨立增減。
+        If 小目標有無 And 小目標B機率 > 0 Then '小目標B取得，在原本10格最大值上減少一格。目標A有所增減的話，通常也會跟著一起消失，所以設定為獨立增減。
             目標失敗機率 = (1 - 小目標B機率)
             一次期望值 = 小目標B機率 * 小目標B數量
             連續不中 = 連續不中 * 目標失敗機率 * 目標失敗機率 * ((承接機率 * 目標失敗機率) + (1 - 承接機率)) * ((承接機率 ^ 2 * 目標失敗機率) + (1 - (承接機率 ^ 2)))

@@ -102,6 +102,8 @@ Public Class 魔物機率uiTests
         Assert.Equal({" 92.4843%", "2.07個"}, 計算())
         勾("小目標yn", False)
         Assert.All(小目標方框, Sub(名稱) Assert.False(控制項(名稱).Visible))
+        '隱藏的小目標機率不再計入
+        Assert.Equal({" 40.9463%", "0.51個"}, 計算())
     End Sub
 
     <Fact>

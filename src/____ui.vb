@@ -37,7 +37,7 @@ Public Class 魔物機率ui
     Dim 報酬術狀態 As Integer = 1
 
     '顯示有小目標所需之方框、文字
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小目標yn.CheckedChanged
+    Private Sub 小目標yn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小目標yn.CheckedChanged
         ' Enabling sub targets takes 2 slots from the main target's maximum.
         If 小目標yn.Checked Then
             Me.subaUI.Visible = True
